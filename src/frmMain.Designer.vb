@@ -1,9 +1,26 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
     Inherits DevComponents.DotNetBar.Metro.MetroAppForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
@@ -2226,4 +2243,150 @@ Partial Class frmMain
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents objMetroShell As DevComponents.DotNetBar.Metro.MetroShell
+    Friend WithEvents btnBuy_2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents objProgress As DevComponents.DotNetBar.Controls.ProgressBarX
+    Friend WithEvents advTree1 As DevComponents.AdvTree.AdvTree
+    Friend WithEvents columnHeader1 As DevComponents.AdvTree.ColumnHeader
+    Friend WithEvents columnHeader2 As DevComponents.AdvTree.ColumnHeader
+    Friend WithEvents columnHeader3 As DevComponents.AdvTree.ColumnHeader
+    Friend WithEvents elementStyle1 As DevComponents.DotNetBar.ElementStyle
+    Friend WithEvents btnTRIM As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents txtOutput As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX25 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX26 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switch83Name As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchCompatAss As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchSystemFilesInMemory As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchLargeSystemCache As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX30 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchHibernate As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents switchNTFTMemoryUsage As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX31 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX22 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchBootDefrag As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX21 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchDateStamp As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchClearPageFile As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchPageFile As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX28 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX29 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX27 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchTRIM As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents lblAHCI As DevComponents.DotNetBar.LabelX
+    Friend WithEvents boxBuyLicense As DevComponents.DotNetBar.Controls.WarningBox
+    Friend WithEvents objMetroStatusBar As DevComponents.DotNetBar.Metro.MetroStatusBar
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents lblURL As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents lblReboot As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents panelStart As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents statusPointer As DevComponents.Instrumentation.GaugeControl
+    Friend WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblEdition As System.Windows.Forms.Label
+    Friend WithEvents lnkBuy As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents linkDownload As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblSerialNumber As System.Windows.Forms.Label
+    Friend WithEvents lblRegisteredUser As System.Windows.Forms.Label
+    Friend WithEvents lblUpdateAvailable As System.Windows.Forms.Label
+    Friend WithEvents lblVersionInfo_1 As System.Windows.Forms.Label
+    Friend WithEvents lblVersion As System.Windows.Forms.Label
+    Friend WithEvents lblRegName_1 As System.Windows.Forms.Label
+    Friend WithEvents linkCheckUpdate As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblSerial_1 As System.Windows.Forms.Label
+    Friend WithEvents lblSerial_2 As System.Windows.Forms.Label
+    Friend WithEvents objStyleManager As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents chkAllUsers As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents btnSwitch_Status As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnSwitch_Optimization As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnSwitch_Trim As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnSwitch_Other As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents objPageSlider As DevComponents.DotNetBar.Controls.PageSlider
+    Friend WithEvents PageSliderPage9 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents PageSliderPage1 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents picCortana As System.Windows.Forms.PictureBox
+    Friend WithEvents lblCortana As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonX6 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBuy_1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBestSettings_1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblIndexing_Head As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblPrefetch_Head As DevComponents.DotNetBar.LabelX
+    Friend WithEvents comboPrefetch As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblIndexing_Sub As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchIndexService As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents txt_desc_Prefetch As DevComponents.DotNetBar.LabelX
+    Friend WithEvents switchPrefetch As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents PageSliderPage2 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonX7 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBuy_3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBestSettings_2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PageSliderPage3 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonX10 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBuy_4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBestSettings_3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PageSliderPage4 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonX13 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBuy_5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBestSettings_4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PageSliderPage5 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonX16 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBuy_6 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBestSettings_5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PageSliderPage6 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonX19 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBuy_7 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBestSettings_6 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PageSliderPage7 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
+    Friend WithEvents objProgressSteps As DevComponents.DotNetBar.ProgressSteps
+    Friend WithEvents StepItem1 As DevComponents.DotNetBar.StepItem
+    Friend WithEvents StepItem2 As DevComponents.DotNetBar.StepItem
+    Friend WithEvents StepItem3 As DevComponents.DotNetBar.StepItem
+    Friend WithEvents StepItem4 As DevComponents.DotNetBar.StepItem
+    Friend WithEvents StepItem5 As DevComponents.DotNetBar.StepItem
+    Friend WithEvents lblAction As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PageSliderPage8 As DevComponents.DotNetBar.Controls.PageSliderPage
+    Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents objStyleManagerAmbient As DevComponents.DotNetBar.StyleManagerAmbient
 End Class
