@@ -53,8 +53,9 @@ Public Class frmMain
         lblEdition.Text = Registry.GetValue(WINDOWS_KEY, "ProductName", "")
         Dim ahci = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\storahci", "Start", Nothing)
         If ahci IsNot Nothing Then lblAHCI.Text = If(ahci = 0, "AHCI mode is enabled", "AHCI mode is not enabled")
-        lblCortana.Visible = Registry.GetValue(WINDOWS_KEY, "CurrentMajorVersionNumber", 0) = 10
-        picCortana.Visible = lblCortana.Visible
+        Dim windows10 As Boolean = Registry.GetValue(WINDOWS_KEY, "CurrentMajorVersionNumber", 0) = 10
+        lblCortana.Visible = windows10
+        picCortana.Visible = windows10
         CheckLicense()
     End Sub
 
