@@ -35,8 +35,8 @@ Public MustInherit Class FormTest
         Next
         Registry.LocalMachine.DeleteSubKeyTree("SYSTEM", False)
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE", False)
-        Settings.ServerURL = "http://127.0.0.1:9"
-        Settings.SerialNumber = ""
+        Settings("ServerURL") = "http://127.0.0.1:9"
+        Settings("SerialNumber") = ""
     End Sub
 
     Protected Sub Start()

@@ -12,7 +12,7 @@ Public Class StatusTests
         probe.Start()
         Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
         probe.Stop()
-        Settings.ServerURL = "http://127.0.0.1:" & port
+        Settings("ServerURL") = "http://127.0.0.1:" & port
         Return VendorServer.Start(Settings.ServerURL & "/", version)
     End Function
 
@@ -81,8 +81,8 @@ Public Class StatusTests
     <Fact>
     Public Sub ASerialTheServerRefusesLeavesTheProgramUnlicensed()
         Using server = StartServer("2.0.0")
-            Settings.RegisteredUser = "Jane Doe"
-            Settings.SerialNumber = "1234-5678"
+            Settings("RegisteredUser") = "Jane Doe"
+            Settings("SerialNumber") = "1234-5678"
             Start()
             Assert.Equal("Not registered", Form.lblRegisteredUser.Text)
             Assert.Equal("Unlicensed version", Form.lblSerialNumber.Text)

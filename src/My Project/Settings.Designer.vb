@@ -1,39 +1,30 @@
 Namespace My
     ' The program's settings: the vendor's server, and the registered user and serial number of its licence.
-    ' Their defaults can be overridden in the userSettings section of TweakSSD.exe.config.
+    ' They are read from the applicationSettings section of TweakSSD.exe.config (src/App.config).
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
         Public Shared ReadOnly Property [Default] As MySettings = CType(Synchronized(New MySettings()), MySettings)
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://www.obnorio.example")>
-        Public Property ServerURL() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("http://www.obnorio.example")>
+        Public ReadOnly Property ServerURL() As String
             Get
                 Return CType(Me("ServerURL"), String)
             End Get
-            Set(value As String)
-                Me("ServerURL") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
-        Public Property RegisteredUser() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
+        Public ReadOnly Property RegisteredUser() As String
             Get
                 Return CType(Me("RegisteredUser"), String)
             End Get
-            Set(value As String)
-                Me("RegisteredUser") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
-        Public Property SerialNumber() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
+        Public ReadOnly Property SerialNumber() As String
             Get
                 Return CType(Me("SerialNumber"), String)
             End Get
-            Set(value As String)
-                Me("SerialNumber") = value
-            End Set
         End Property
     End Class
 
