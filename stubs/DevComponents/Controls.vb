@@ -47,6 +47,12 @@ Namespace DevComponents.DotNetBar
                 ForeColor = value
             End Set
         End Property
+
+        ' a button given no colour table takes the style manager's base colour
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            If ColorTable = eButtonColor.None AndAlso StyleManager.Colors IsNot Nothing Then BackColor = StyleManager.Colors.BaseColor
+        End Sub
     End Class
 
     Public Class LabelX
