@@ -1,5 +1,7 @@
 ' Stand-in for the DevComponents Instrumentation gauge: draws its frame, its texts and its linear scales
 ' (sections, tick marks, custom labels and pointers at their Value). Locations and sizes are fractions of the control.
+Imports DevComponents.DotNetBar
+
 Namespace DevComponents.Instrumentation
     Public Class GradientFillColor
         Public Property BorderColor As Color
@@ -51,26 +53,6 @@ Namespace DevComponents.Instrumentation
         Protected Sub Redraw()
             If TypeOf Owner Is GaugeItem Then CType(Owner, GaugeItem).Redraw()
             If TypeOf Owner Is Control Then CType(Owner, Control).Invalidate()
-        End Sub
-    End Class
-
-    Public Class GaugeItemCollection(Of T As GaugeItem)
-        Inherits Collection(Of T)
-        Private ReadOnly owner As Object
-
-        Public Sub New(owner As Object)
-            Me.owner = owner
-        End Sub
-
-        Public Sub AddRange(items As T())
-            For Each entry In items
-                Add(entry)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As T)
-            item.Owner = owner
-            MyBase.InsertItem(index, item)
         End Sub
     End Class
 
@@ -133,7 +115,7 @@ Namespace DevComponents.Instrumentation
         Inherits GaugeItem
         Public Property BorderColor As Color
         Public Property BorderWidth As Integer
-        Public ReadOnly Property CustomLabels As New GaugeItemCollection(Of GaugeCustomLabel)(Me)
+        Public ReadOnly Property CustomLabels As New ItemCollection(Of GaugeCustomLabel)(Sub(item) item.Owner = Me)
         Public ReadOnly Property Labels As New GaugeTickMark
         Public Property Location As PointF
         Public ReadOnly Property MajorTickMarks As New GaugeTickMark
@@ -141,8 +123,8 @@ Namespace DevComponents.Instrumentation
         Public ReadOnly Property MinorTickMarks As New GaugeTickMark
         Public ReadOnly Property MinPin As New GaugePin
         Public Property Orientation As Orientation
-        Public ReadOnly Property Pointers As New GaugeItemCollection(Of GaugePointer)(Me)
-        Public ReadOnly Property Sections As New GaugeItemCollection(Of GaugeSection)(Me)
+        Public ReadOnly Property Pointers As New ItemCollection(Of GaugePointer)(Sub(item) item.Owner = Me)
+        Public ReadOnly Property Sections As New ItemCollection(Of GaugeSection)(Sub(item) item.Owner = Me)
         Public Property Size As SizeF
         Public Property Width As Single
 
@@ -191,13 +173,13 @@ Namespace DevComponents.Instrumentation
         Inherits Control
         Implements ISupportInitialize
         Public ReadOnly Property Frame As New GaugeFrame
-        Public ReadOnly Property GaugeItems As GaugeItemCollection(Of GaugeItem)
-        Public ReadOnly Property LinearScales As GaugeItemCollection(Of GaugeLinearScale)
+        Public ReadOnly Property GaugeItems As ItemCollection(Of GaugeItem)
+        Public ReadOnly Property LinearScales As ItemCollection(Of GaugeLinearScale)
         Public Property LicenseKey As String
 
         Public Sub New()
-            GaugeItems = New GaugeItemCollection(Of GaugeItem)(Me)
-            LinearScales = New GaugeItemCollection(Of GaugeLinearScale)(Me)
+            GaugeItems = New ItemCollection(Of GaugeItem)(Sub(item) item.Owner = Me)
+            LinearScales = New ItemCollection(Of GaugeLinearScale)(Sub(item) item.Owner = Me)
             DoubleBuffered = True
         End Sub
 

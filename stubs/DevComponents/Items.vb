@@ -108,24 +108,24 @@ Namespace DevComponents.DotNetBar
         End Property
     End Class
 
-    Public Class ItemCollection
-        Inherits Collection(Of BaseItem)
-        Private ReadOnly owner As Control
+    ''' <summary>A list of parts that hands each part added to its holder.</summary>
+    Public Class ItemCollection(Of T)
+        Inherits Collection(Of T)
+        Private ReadOnly added As Action(Of T)
 
-        Public Sub New(owner As Control)
-            Me.owner = owner
+        Friend Sub New(added As Action(Of T))
+            Me.added = added
         End Sub
 
-        Public Sub AddRange(items As BaseItem())
+        Public Sub AddRange(items As T())
             For Each entry In items
                 Add(entry)
             Next
         End Sub
 
-        Protected Overrides Sub InsertItem(index As Integer, item As BaseItem)
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
             MyBase.InsertItem(index, item)
-            owner.Controls.Add(item.View)
-            owner.Controls.SetChildIndex(item.View, index)
+            added(item)
         End Sub
     End Class
 
@@ -135,10 +135,10 @@ Namespace DevComponents.DotNetBar
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public Property ContainerControlProcessDialogKey As Boolean
         Public Property LicenseKey As String
-        Public ReadOnly Property Items As ItemCollection
+        Public ReadOnly Property Items As ItemCollection(Of BaseItem)
 
         Public Sub New()
-            Items = New ItemCollection(Me)
+            Items = New ItemCollection(Of BaseItem)(Sub(item) Controls.Add(item.View))
             WrapContents = False
         End Sub
     End Class
