@@ -79,12 +79,6 @@ Namespace DevComponents.AdvTree
         Public Sub New(text As String)
             Cells.Add(New Cell(text))
         End Sub
-
-        Public ReadOnly Property Text As String
-            Get
-                Return Cells(0).Text
-            End Get
-        End Property
     End Class
 
     Public Class Cell
