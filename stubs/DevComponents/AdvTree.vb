@@ -1,7 +1,5 @@
 ' Stand-in for the DevComponents AdvTree control: a ListView in details view that shows each node's
 ' cells under the columns, and tells which node is selected.
-Imports DevComponents.DotNetBar
-
 Namespace DevComponents.AdvTree
     Public Class AdvTree
         Inherits ListView

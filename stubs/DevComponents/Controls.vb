@@ -1,7 +1,5 @@
 ' Stand-in for the DotNetBar controls that frmMain uses, each built on a plain Windows Forms control.
 ' Text markup (<b>, <br/>) is dropped, a <br/> turned into a line break.
-Imports System.Text.RegularExpressions
-
 Namespace DevComponents.DotNetBar
     Friend Module Markup
         Public Function Plain(text As String) As String

@@ -1,7 +1,5 @@
 ' Stand-in for the DevComponents Instrumentation gauge: draws its frame, its texts and its linear scales
 ' (sections, tick marks, custom labels and pointers at their Value). Locations and sizes are fractions of the control.
-Imports DevComponents.DotNetBar
-
 Namespace DevComponents.Instrumentation
     Public Class GradientFillColor
         Public Property BorderColor As Color
