@@ -59,8 +59,14 @@ Namespace DevComponents.DotNetBar
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public Property ImageTextSpacing As Integer
         Public Property TextAlignment As StringAlignment
-        Public Property TextLineAlignment As StringAlignment
+        Public Property TextLineAlignment As StringAlignment = StringAlignment.Center
         Public Property WordWrap As Boolean
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            ' Near, Center and Far (0, 1, 2) pick the column and the row; ContentAlignment has a bit a place, four bits a row.
+            TextAlign = CType(1 << (TextAlignment + 4 * TextLineAlignment), ContentAlignment)
+            MyBase.OnPaint(e)
+        End Sub
 
         Public Shadows Property Text As String
             Get
