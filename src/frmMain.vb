@@ -152,7 +152,8 @@ Public Class frmMain
         Try
             Dim latest = AskServer("version")
             lblUpdateAvailable.Text = "v" & latest
-            If New Version(latest) > My.Application.Info.Version Then
+            Dim newest As Version = Nothing
+            If Version.TryParse(latest, newest) AndAlso newest > My.Application.Info.Version Then
                 linkCheckUpdate.Visible = False
                 linkDownload.Visible = True
             End If

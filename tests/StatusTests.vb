@@ -54,11 +54,16 @@ Public Class StatusTests
     End Sub
 
     <Fact>
-    Public Sub UpdateCheckWithTheSameVersionOrNoServer()
+    Public Sub UpdateCheckWithTheSameVersionAnAnswerThatIsNoVersionOrNoServer()
         Using server = StartServer("2.0.0")
             Start()
             ClickLink(Form.linkCheckUpdate)
             Assert.Equal("v2.0.0", Form.lblUpdateAvailable.Text)
+            Assert.False(Form.linkDownload.Visible)
+        End Using
+        Using server = StartServer("2.1.0-beta")
+            ClickLink(Form.linkCheckUpdate)
+            Assert.Equal("v2.1.0-beta", Form.lblUpdateAvailable.Text)
             Assert.False(Form.linkDownload.Visible)
         End Using
         ClickLink(Form.linkCheckUpdate)
