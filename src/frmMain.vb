@@ -215,9 +215,10 @@ Public Class frmMain
         If bLicensed AndAlso advTree1.SelectedNode IsNot Nothing Then RetrimDisk(advTree1.SelectedNode.Tag)
     End Sub
 
-    ''' <summary>Retrims each lettered volume of a disk with defrag.exe, showing its output and the run's progress.</summary>
+    ''' <summary>Retrims each lettered volume of a disk with defrag.exe, showing its output and the run's progress.
+    ''' The disk list and btnTRIM stay off until the run ends.</summary>
     Friend Sub RetrimDisk(diskNumber As String)
-        Dim volumes As New List(Of String)
+        Dim volumes As New List(Of String), failed As New List(Of String)
         For Each part In Storage().ExecQuery("SELECT * FROM MSFT_Partition")
             If CStr(part.DiskNumber) = diskNumber AndAlso part.DriveLetter <> 0 Then volumes.Add(ChrW(part.DriveLetter) & ":")
         Next
@@ -229,6 +230,8 @@ Public Class frmMain
         objProgress.Maximum = volumes.Count
         objProgress.Value = 0
         objProgressSteps.Visible = True
+        advTree1.Enabled = False
+        btnTRIM.Enabled = False
         For i = 0 To volumes.Count - 1
             lblAction.Text = "Optimizing volume " & volumes(i)
             Dim defrag = Process.Start(New ProcessStartInfo("defrag.exe", volumes(i) & " /L") With {.UseShellExecute = False, .RedirectStandardOutput = True, .CreateNoWindow = True})
@@ -237,12 +240,19 @@ Public Class frmMain
                 Application.DoEvents()
             Loop
             defrag.WaitForExit()
+            If defrag.ExitCode <> 0 Then failed.Add(volumes(i))
             objProgress.Value = i + 1
             ' steps 1 to 4 fill as the share of the volumes done grows
             For s = 0 To 3
                 If (s + 1) * volumes.Count <= 4 * (i + 1) Then steps(s).Value = 100
             Next
         Next
+        advTree1.Enabled = True
+        UpdateTrimButton()
+        If failed.Count > 0 Then
+            lblAction.Text = "Retrim failed on volume " & String.Join(", ", failed)
+            Return
+        End If
         For Each stepItem In steps
             stepItem.Value = 100
         Next
