@@ -4,7 +4,7 @@ Public Class TrimTests
     Public Sub New()
         IO.File.WriteAllLines(Path.Combine(TestApp.Work, "devices.txt"), {
             "MSFT_PhysicalDisk" & vbTab & "DeviceId=0" & vbTab & "FriendlyName=Samsung SSD 860" & vbTab & "MediaType=4",
-            "MSFT_PhysicalDisk" & vbTab & "DeviceId=1" & vbTab & "FriendlyName=WD Blue" & vbTab & "MediaType=3",
+            "MSFT_PhysicalDisk" & vbTab & "DeviceId=1" & vbTab & "FriendlyName=WD Blue" & vbTab & "MediaType=3" & vbTab & "Size=1000204886016",
             "MSFT_Partition" & vbTab & "DiskNumber=0" & vbTab & "DriveLetter=0",
             "MSFT_Partition" & vbTab & "DiskNumber=0" & vbTab & "DriveLetter=C",
             "MSFT_Partition" & vbTab & "DiskNumber=1" & vbTab & "DriveLetter=E",

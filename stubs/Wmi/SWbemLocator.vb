@@ -1,7 +1,7 @@
 ' Stands in for WMI's scripting locator (ProgId WbemScripting.SWbemLocator) and Windows' storage classes
 ' MSFT_PhysicalDisk and MSFT_Partition. A query "SELECT * FROM CLASS" answers the objects of that class
 ' in the device list named by the environment variable TWEAKSSD_DEVICES: one object a line, the class name
-' first, then NAME=VALUE pairs, all separated by tabs. A letter given for a number (DriveLetter=C) stands for its code.
+' first, then NAME=VALUE pairs, all separated by tabs; a NAME the class doesn't hold is passed over. A letter given for a number (DriveLetter=C) stands for its code.
 Namespace WbemScripting
     <ProgId("WbemScripting.SWbemLocator")>
     Public Class SWbemLocator
@@ -23,6 +23,7 @@ Namespace WbemScripting
                 For Each field In fields.Skip(1)
                     Dim pair = field.Split({"="c}, 2)
                     Dim target = instance.GetType().GetProperty(pair(0))
+                    If target Is Nothing Then Continue For
                     Dim number As Integer
                     If target.PropertyType Is GetType(String) Then
                         target.SetValue(instance, pair(1))
