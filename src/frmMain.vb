@@ -238,6 +238,7 @@ Public Class frmMain
             Do Until defrag.StandardOutput.EndOfStream
                 txtOutput.AppendText(defrag.StandardOutput.ReadLine() & vbCrLf)
                 Application.DoEvents()
+                If IsDisposed Then Return ' the window was closed during the run
             Loop
             defrag.WaitForExit()
             If defrag.ExitCode <> 0 Then failed.Add(volumes(i))
